@@ -134,7 +134,7 @@ Partial Class huusui
         Me.kita.BackColor = System.Drawing.Color.Transparent
         Me.kita.Cursor = System.Windows.Forms.Cursors.Hand
         Me.kita.Font = New System.Drawing.Font("ＭＳ 明朝", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.kita.ForeColor = System.Drawing.Color.Transparent
+        Me.kita.ForeColor = System.Drawing.Color.White
         Me.kita.Location = New System.Drawing.Point(196, 80)
         Me.kita.Name = "kita"
         Me.kita.Size = New System.Drawing.Size(30, 19)

@@ -64,6 +64,12 @@ Public Class huusui
         "●ラジオボタンの「使い方」を選んだ場合" & vbCrLf & _
         "1. 風水システムの使い方が表示されます。" & vbCrLf & vbCrLf
 
+        ' Mono's RichTextBox ignores a SelectionColor set on an empty selection inside a line, so
+        ' 水色 stays black there. Colouring the word once the whole help is written works on both.
+        RichTextBox1.Select(RichTextBox1.Find("水色"), 2)
+        RichTextBox1.SelectionColor = Color.LightBlue
+        RichTextBox1.Select(RichTextBox1.TextLength, 0)
+
     End Sub
 
 
@@ -1451,6 +1457,12 @@ Public Class huusui
         "2. 左に表示されます。" & vbCrLf & vbCrLf & _
         "●ラジオボタンの「使い方」を選んだ場合" & vbCrLf & _
         "1. 風水システムの使い方が表示されます。" & vbCrLf & vbCrLf
+
+        ' Mono's RichTextBox ignores a SelectionColor set on an empty selection inside a line, so
+        ' 水色 stays black there. Colouring the word once the whole help is written works on both.
+        RichTextBox1.Select(RichTextBox1.Find("水色"), 2)
+        RichTextBox1.SelectionColor = Color.LightBlue
+        RichTextBox1.Select(RichTextBox1.TextLength, 0)
 
 
         ' With empty text, the labels show nothing on the chart until RadioButton1 or RadioButton2
