@@ -65,7 +65,7 @@ Public Class huusui
         "1. 風水システムの使い方が表示されます。" & vbCrLf & vbCrLf
 
         ' Mono's RichTextBox ignores a SelectionColor set on an empty selection inside a line, so
-        ' 水色 stays black there. Colouring the word once the whole help is written works on both.
+        ' 水色 stays black there. Colouring the word once the whole help is written works on .NET too.
         RichTextBox1.Select(RichTextBox1.Find("水色"), 2)
         RichTextBox1.SelectionColor = Color.LightBlue
         RichTextBox1.Select(RichTextBox1.TextLength, 0)
@@ -1459,7 +1459,7 @@ Public Class huusui
         "1. 風水システムの使い方が表示されます。" & vbCrLf & vbCrLf
 
         ' Mono's RichTextBox ignores a SelectionColor set on an empty selection inside a line, so
-        ' 水色 stays black there. Colouring the word once the whole help is written works on both.
+        ' 水色 stays black there. Colouring the word once the whole help is written works on .NET too.
         RichTextBox1.Select(RichTextBox1.Find("水色"), 2)
         RichTextBox1.SelectionColor = Color.LightBlue
         RichTextBox1.Select(RichTextBox1.TextLength, 0)
