@@ -122,7 +122,7 @@ Partial Class huusui
         Me.ComboBox1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ComboBox1.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.ItemHeight = 16
+        Me.ComboBox1.ItemHeight = 24
         Me.ComboBox1.Location = New System.Drawing.Point(0, 389)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(430, 24)
