@@ -104,39 +104,56 @@ Public Class huusui
         kita.Location = New Point(196, 80)
         ' Font is immutable, so a new Font is built from the old family and style with only the
         ' size changed: 14 pt here, 10 pt in content mode.
+        ' The replaced Font is disposed once the label holds the new one.
         Dim kitafont As New Font(kita.Font.FontFamily, 14, kita.Font.Style)
+        Dim kitaoldfont As Font = kita.Font
         kita.Font = kitafont
+        kitaoldfont.Dispose()
 
         hokutou.Text = "北東"
         Dim hokutoufont As New Font(hokutou.Font.FontFamily, 14, hokutou.Font.Style)
+        Dim hokutouoldfont As Font = hokutou.Font
         hokutou.Font = hokutoufont
+        hokutouoldfont.Dispose()
 
         higasi.Text = "東"
         higasi.Location = New Point(301, 185)
         Dim higasifont As New Font(higasi.Font.FontFamily, 14, hokutou.Font.Style)
+        Dim higasioldfont As Font = higasi.Font
         higasi.Font = higasifont
+        higasioldfont.Dispose()
 
         nantou.Text = "南東"
         Dim nantoufont As New Font(nantou.Font.FontFamily, 14, nantou.Font.Style)
+        Dim nantouoldfont As Font = nantou.Font
         nantou.Font = nantoufont
+        nantouoldfont.Dispose()
 
         minami.Text = "南"
         minami.Location = New Point(199, 288)
         Dim minamifont As New Font(minami.Font.FontFamily, 14, minami.Font.Style)
+        Dim minamioldfont As Font = minami.Font
         minami.Font = minamifont
+        minamioldfont.Dispose()
 
         nansei.Text = "南西"
         Dim nanseifont As New Font(nansei.Font.FontFamily, 14, nansei.Font.Style)
+        Dim nanseioldfont As Font = nansei.Font
         nansei.Font = nanseifont
+        nanseioldfont.Dispose()
 
         nisi.Text = "西"
         nisi.Location = New Point(95, 185)
         Dim nisifont As New Font(nisi.Font.FontFamily, 14, nisi.Font.Style)
+        Dim nisioldfont As Font = nisi.Font
         nisi.Font = nisifont
+        nisioldfont.Dispose()
 
         hokusei.Text = "北西"
         Dim hokuseifont As New Font(hokusei.Font.FontFamily, 14, hokusei.Font.Style)
+        Dim hokuseioldfont As Font = hokusei.Font
         hokusei.Font = hokuseifont
+        hokuseioldfont.Dispose()
 
     End Sub
 
@@ -166,38 +183,54 @@ Public Class huusui
         kita.Location = New Point(173, 75)
         ' At 10 pt the two-line labels stay within the chart image.
         Dim kitafont As New Font(kita.Font.FontFamily, 10, kita.Font.Style)
+        Dim kitaoldfont As Font = kita.Font
         kita.Font = kitafont
+        kitaoldfont.Dispose()
 
         hokutou.Text = "部屋別" & vbCrLf & "風水術"
         Dim hokutoufont As New Font(hokutou.Font.FontFamily, 10, hokutou.Font.Style)
+        Dim hokutouoldfont As Font = hokutou.Font
         hokutou.Font = hokutoufont
+        hokutouoldfont.Dispose()
 
         higasi.Text = "金運"
         higasi.Location = New Point(294, 185)
         Dim higasifont As New Font(higasi.Font.FontFamily, 10, hokutou.Font.Style)
+        Dim higasioldfont As Font = higasi.Font
         higasi.Font = higasifont
+        higasioldfont.Dispose()
 
         nantou.Text = "恋愛運"
         Dim nantoufont As New Font(nantou.Font.FontFamily, 10, nantou.Font.Style)
+        Dim nantouoldfont As Font = nantou.Font
         nantou.Font = nantoufont
+        nantouoldfont.Dispose()
 
         minami.Text = "健康運"
         minami.Location = New Point(187, 288)
         Dim minamifont As New Font(minami.Font.FontFamily, 10, minami.Font.Style)
+        Dim minamioldfont As Font = minami.Font
         minami.Font = minamifont
+        minamioldfont.Dispose()
 
         nansei.Text = "仕事運"
         Dim nanseifont As New Font(nansei.Font.FontFamily, 10, nansei.Font.Style)
+        Dim nanseioldfont As Font = nansei.Font
         nansei.Font = nanseifont
+        nanseioldfont.Dispose()
 
         nisi.Text = "風水の" & vbCrLf & "基礎知識"
         nisi.Location = New Point(78, 185)
         Dim nisifont As New Font(nisi.Font.FontFamily, 10, nisi.Font.Style)
+        Dim nisioldfont As Font = nisi.Font
         nisi.Font = nisifont
+        nisioldfont.Dispose()
 
         hokusei.Text = "風水" & vbCrLf & "導入"
         Dim hokuseifont As New Font(hokusei.Font.FontFamily, 10, hokusei.Font.Style)
+        Dim hokuseioldfont As Font = hokusei.Font
         hokusei.Font = hokuseifont
+        hokuseioldfont.Dispose()
 
     End Sub
 
