@@ -372,8 +372,6 @@ Public Class huusui
         If RadioButton1.Checked Then
             Label1.Visible = True
             ComboBox1.BackColor = Color.PowderBlue
-            ComboBox1.BackColor = Color.PowderBlue
-            ComboBox1.BackColor = Color.PowderBlue
             ComboBox1.Items.Add("風水導入ガイド")
             ComboBox1.Items.Add("風水の基礎は掃除")
             ComboBox1.DropDownStyle = ComboBoxStyle.DropDownList
