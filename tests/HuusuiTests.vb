@@ -64,7 +64,7 @@ Public Class HuusuiTests
             Assert.Equal(Directions, Labels(f).Select(Function(l) l.Text).ToArray())
             For Each l In Labels(f)
                 Assert.Same(f.hakke, l.Parent)
-                Assert.Equal(255, CInt(l.ForeColor.A))
+                Assert.Equal(255, l.ForeColor.A)
             Next
         End Using
     End Sub
